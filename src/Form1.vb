@@ -307,10 +307,10 @@ Public Class Form1
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged, RadioButton4.CheckedChanged
         If RadioButton4.Checked = True Then
             ' The picture is loaded from the startup folder. A missing file throws here.
-            PictureBox1.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\5-1208-2.gif")
+            PictureBox1.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "5-1208-2.gif"))
         End If
         If RadioButton5.Checked = True Then
-            PictureBox1.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\6-1568-2.gif")
+            PictureBox1.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "6-1568-2.gif"))
         End If
         PictureBox1.Refresh()
     End Sub
