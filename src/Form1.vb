@@ -162,13 +162,12 @@ Public Class Form1
             Dim line2 As String = sr2.ReadLine()
             ComboBox3.Items.Add(line2)
         Loop
+        sr.Close()
+        sr2.Close()
         ' This throws on an empty file, since index 0 does not exist. Form1_Load catches it and
         ' falls back to read2.
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
-
-        sr.Close()
-        sr2.Close()
     End Sub
 
     Public Sub read2()
@@ -198,6 +197,8 @@ Public Class Form1
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message + vbCrLf & vbCrLf & "フォームが開いてから　ファイルメニューの名前登録　から登録して下さい。")
+            ' read may have added the phrases before it failed; read2 adds them again.
+            ComboBox3.Items.Clear()
             read2()
         End Try
 
