@@ -15,8 +15,6 @@ Partial Class 定型文
         '
         '定型文
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.ClientSize = New System.Drawing.Size(294, 380)
         Me.Name = "定型文"
         Me.Text = "定型文登録"
         Me.ResumeLayout(False)
