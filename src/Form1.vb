@@ -197,7 +197,7 @@ Public Class Form1
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message + vbCrLf & vbCrLf & "フォームが開いてから　ファイルメニューの名前登録　から登録して下さい。")
-            ' read may have added the phrases before it failed; read2 adds them again.
+            ' read may have added the phrases before it failed, and read2 adds them all.
             ComboBox3.Items.Clear()
             read2()
         End Try

@@ -16,8 +16,8 @@ Public Class 名前登録
     End Function
 
     Private Sub 名前登録_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        ' A closed dialog is only hidden, and Load does not run again when it is shown the next
-        ' time, so the box is filled here each time the dialog opens.
+        ' A closed dialog is only hidden and the same one is shown again, so the box is filled each
+        ' time the dialog opens.
         If Me.Visible Then
             If File.Exists(パス()) Then
                 TextBox1.Lines = File.ReadAllLines(パス(), Encoding.Default)
