@@ -152,20 +152,20 @@ Public Class Form1
         ' Encoding.Default is the system ANSI code page, so the list files must be saved in it.
         ' Every line, including blank ones, becomes an item.
         Dim sr As New StreamReader(System.Windows.Forms.Application.StartupPath & "\名前.txt", Encoding.Default)
-        Dim sr2 As New StreamReader(System.Windows.Forms.Application.StartupPath & "\定型文.txt", Encoding.Default)
         Do While sr.Peek() >= 0
             Dim line As String = sr.ReadLine()
             ComboBox2.Items.Add(line)
         Loop
+        sr.Close()
+        Dim sr2 As New StreamReader(System.Windows.Forms.Application.StartupPath & "\定型文.txt", Encoding.Default)
 
         Do While sr2.Peek() >= 0
             Dim line2 As String = sr2.ReadLine()
             ComboBox3.Items.Add(line2)
         Loop
-        sr.Close()
         sr2.Close()
-        ' This throws on an empty file, since index 0 does not exist. Form1_Load catches it and
-        ' falls back to read2.
+        ' This throws on an empty file, since index 0 does not exist. Form1_Load and the 名前登録
+        ' menu catch it and fall back to read2.
         ComboBox2.SelectedIndex = 0
         ComboBox3.SelectedIndex = 0
     End Sub
@@ -178,9 +178,10 @@ Public Class Form1
             ComboBox3.Items.Add(line)
         Loop
 
-        ComboBox3.SelectedIndex = 0
-
         sr.Close()
+
+        ' An empty phrase file leaves the list with nothing selected.
+        If ComboBox3.Items.Count > 0 Then ComboBox3.SelectedIndex = 0
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -189,7 +190,7 @@ Public Class Form1
         ' If the name file is missing, registration runs first. Any failure while reading shows
         ' the message and loads only the phrase list.
         Try
-            If Not System.IO.File.Exists("名前.txt") Then
+            If Not System.IO.File.Exists(System.Windows.Forms.Application.StartupPath & "\名前.txt") Then
                 Call 名前登録.ShowDialog()
                 read()
             Else
@@ -258,7 +259,15 @@ Public Class Form1
         ' twice.
         ComboBox2.Items.Clear()
         ComboBox3.Items.Clear()
-        read()
+        ' As at the start, a names file that cannot be read shows the message and loads only the
+        ' phrase list.
+        Try
+            read()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message + vbCrLf & vbCrLf & "ファイルメニューの名前登録　から登録して下さい。")
+            ComboBox3.Items.Clear()
+            read2()
+        End Try
         Me.Refresh()
     End Sub
 

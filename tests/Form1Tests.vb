@@ -46,6 +46,11 @@ Public Class Form1Tests
         Assert.True(f.GroupBox7.Enabled)
         Assert.Equal(My.Settings.Font_種類_.Name & " (Regular) 39.75 Point", f.Label5.Text)
         Assert.Equal(My.Settings.Font_名前_.Name & " (Regular) 36 Point", f.Label6.Text)
+
+        ' A read that fails on the phrase file leaves the names file free.
+        File.Delete(定型文)
+        Assert.Throws(Of FileNotFoundException)(Sub() f.read())
+        File.WriteAllLines(名前, {"山田太郎"})
     End Sub
 
     <Fact>
@@ -105,6 +110,16 @@ Public Class Form1Tests
 
         Assert.Equal(saved, File.ReadAllBytes(名前))
         Assert.Equal({New String() {"山田花子"}, New String() {"佐藤一郎", "高橋次郎"}}, shown)
+
+        ' Registering no names shows the message and keeps the phrases, each once.
+        Using New Dialogs(Sub(d)
+                              CType(d, 名前登録).TextBox1.Text = ""
+                              CType(d, 名前登録).Button1.PerformClick()
+                          End Sub, AddressOf Dialogs.OK)
+            f.名前登録ToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Empty(f.ComboBox2.Items)
+        Assert.Equal(出荷の種類, Items(f.ComboBox3))
     End Sub
 
     <Fact>
@@ -129,6 +144,14 @@ Public Class Form1Tests
         Assert.True(f.RadioButton4.Checked)
         Assert.NotNull(f.PictureBox1.Image)
         Assert.NotSame(buddhist, f.PictureBox1.Image)
+
+        Using New Dialogs(Sub(d)
+                              CType(d, 定型文).TextBox1.Text = ""
+                              CType(d, 定型文).Button1.PerformClick()
+                          End Sub)
+            f.定型文登録TToolStripMenuItem1.PerformClick()
+        End Using
+        Assert.Empty(f.ComboBox3.Items)
     End Sub
 
     <Fact>
