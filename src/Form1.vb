@@ -315,6 +315,7 @@ Public Class Form1
     End Sub
 
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged, RadioButton4.CheckedChanged
+        Dim old As System.Drawing.Image = PictureBox1.Image
         If RadioButton4.Checked = True Then
             ' The picture is loaded from the startup folder. A missing file throws here.
             PictureBox1.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "5-1208-2.gif"))
@@ -322,6 +323,8 @@ Public Class Form1
         If RadioButton5.Checked = True Then
             PictureBox1.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "6-1568-2.gif"))
         End If
+        ' The picture that was replaced is released.
+        If old IsNot Nothing And old IsNot PictureBox1.Image Then old.Dispose()
         PictureBox1.Refresh()
     End Sub
 
