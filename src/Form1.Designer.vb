@@ -583,7 +583,7 @@ Partial Class Form1
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.Filter = """テキスト(*.txt)|*.txt|すべてのファイル(*.*)|*.*"""
+        Me.OpenFileDialog1.Filter = "テキスト(*.txt)|*.txt|すべてのファイル(*.*)|*.*"
         Me.OpenFileDialog1.Title = "登録名を開く"
         '
         'ComboBox1
