@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The jobs of 名前印刷, each through Form1 as the program starts it, in the test output folder,
-''' which holds part.exe's files and is Application.StartupPath.
+''' which holds 名前印刷.exe's files and is Application.StartupPath.
 ''' </summary>
 Public Class Form1Tests
     Implements IDisposable
